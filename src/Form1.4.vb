@@ -359,7 +359,7 @@ Partial Public Class Form1
                         wk_str1 = Hex(wk_str1)
                         wk_int1 = wk_str1.Length
                         If wk_int1 <= 8 Then
-                            wk_str1 = "FFFFFFFF" & Hex(wk_str1)
+                            wk_str1 = "FFFFFFFF" & wk_str1
                         End If
                     Else
                         wk_str1 = Hex(wk_str1)
@@ -375,7 +375,7 @@ Partial Public Class Form1
                         wk_str1 = Hex(wk_str1)
                         wk_int1 = wk_str1.Length
                         If wk_int1 <= 8 Then
-                            wk_str1 = "FFFFFFFF" & Hex(wk_str1)
+                            wk_str1 = "FFFFFFFF" & wk_str1
                         End If
                     Else
                         wk_str1 = Hex(wk_str1)

@@ -457,15 +457,15 @@ Partial Public Class Form1
     ''' <summary>
     ''' Runs before the focused control sees the key. Returning True marks the key as handled, so
     ''' F10, Shift+F10 and the four arrow keys never get default processing, whether or not an
-    ''' action ran. Message 260 is WM_SYSKEYDOWN, which Windows sends for F10 and Shift+F10. The
-    ''' actions run only on that message and only while env_funckey is set, and Shift+F10 does
-    ''' nothing while numbase is 2.
+    ''' action ran. Message 260 is WM_SYSKEYDOWN, which Windows sends for F10 and Shift+F10, and 256
+    ''' is WM_KEYDOWN, which Mono sends for them. The actions run only on a key-down message of
+    ''' either kind and only while env_funckey is set, and Shift+F10 does nothing while numbase is 2.
     ''' </summary>
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         'F10キーの処理を上書き
         If keyData = Keys.F10 Then
             'F10キーが押されたとき
-            If msg.Msg = 260 And env_funckey = True Then
+            If (msg.Msg = 256 Or msg.Msg = 260) And env_funckey = True Then
                 ' F10 always acts on memory slot 10, passing its value with commas removed and its
                 ' scale text.
                 evbefen_get(evbefen_cutcomma(L_value10.Text, L_scale10.Text), L_scale10.Text)
@@ -478,7 +478,7 @@ Partial Public Class Form1
         If keyData = (Keys.F10 Or Keys.Shift) Then
             'Shift+F10キーが押されたとき
             '押されたキーが10進数変換発動キーのとき
-            If msg.Msg = 260 And env_funckey = True AndAlso numbase <> 2 Then
+            If (msg.Msg = 256 Or msg.Msg = 260) And env_funckey = True AndAlso numbase <> 2 Then
                 '10進数へ変換
                 evbefen_set(10)
             End If
