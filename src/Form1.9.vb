@@ -18,6 +18,7 @@ Partial Public Class Form1
             If chkdata.Length <= 24 Then
                 Return False
             End If
+            Return True
         ElseIf chktype1 = 2 Then
             If chkdata = "HEX" Or chkdata = "DEC" Or chkdata = "OCT" Then
                 Return False
