@@ -3,6 +3,8 @@ Imports System.Reflection
 Imports System.Runtime.ExceptionServices
 Imports System.Threading
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Runs every test on one thread, as the program runs on one: My.Forms keeps its default forms per
 ''' thread, and Dialog1 and Dialog2 write to the Form1 of the thread that shows them.

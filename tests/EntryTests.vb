@@ -1,0 +1,46 @@
+Public Class EntryTests
+    ''' <summary>Job 2: digits by button and key show in the display, the digit count and all four bases.</summary>
+    <Fact>
+    Sub DigitsByButtonAndKeyShowInAllFourBases()
+        Ui.Run(Sub()
+                   Dim f = Ui.Start()
+                   Ui.Click(f.B_num1, f.B_num2)
+                   Ui.Press(f, Keys.D3)
+                   Assert.Equal("123.", f.L_main.Text)
+                   Assert.Equal("3,0", f.L_digit.Text)
+                   Assert.Equal({"7B", "123", "173", "1111011"}, {f.L_hex.Text, f.L_dec.Text, f.L_oct.Text, f.L_bin.Text})
+                   Ui.Click(f.B_period, f.B_num5)
+                   Assert.Equal("123.5", f.L_main.Text)
+                   Assert.Equal("3,1", f.L_digit.Text)
+                   Ui.Click(f.B_hex, f.B_numA)
+                   Ui.Press(f, Keys.F)
+                   Assert.Equal("AF", f.L_main.Text)
+                   Assert.Equal("175", f.L_dec.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Sub EachBaseKeepsItsOwnDigitLimitAndOnlyDecHasAPoint()
+        Ui.Run(Sub()
+                   Dim f = Ui.Start()
+                   Ui.Click(Enumerable.Repeat(f.B_num9, 20).ToArray())
+                   Assert.Equal(New String("9"c, 18) & ".", f.L_main.Text)
+                   Assert.True(f.B_period.Enabled)
+                   Ui.Click(f.B_hex)
+                   Ui.Click(Enumerable.Repeat(f.B_numF, 17).ToArray())
+                   Assert.Equal(New String("F"c, 16), f.L_main.Text)
+                   Assert.False(f.B_period.Enabled)
+                   Ui.Click(f.B_oct)
+                   Ui.Click(Enumerable.Repeat(f.B_num7, 22).ToArray())
+                   Assert.Equal(New String("7"c, 21), f.L_main.Text)
+                   Ui.Click(f.B_ca, f.B_num1)
+                   Ui.Click(Enumerable.Repeat(f.B_num7, 22).ToArray())
+                   Assert.Equal("1" & New String("7"c, 21), f.L_main.Text)
+                   Assert.False(f.B_period.Enabled)
+                   Ui.Click(f.B_bin)
+                   Ui.Click(Enumerable.Repeat(f.B_num1, 65).ToArray())
+                   Assert.Equal(New String("1"c, 64), f.L_main.Text)
+                   Assert.False(f.B_period.Enabled)
+               End Sub)
+    End Sub
+End Class
