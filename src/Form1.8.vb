@@ -510,8 +510,8 @@ Partial Public Class Form1
         Return False
     End Function
     ''' <summary>
-    ''' Opens minohelp.htm through the shell with the program associated with .htm files. The name
-    ''' is resolved against the current directory.
+    ''' Opens minohelp.htm through the shell with the program associated with .htm files, or with
+    ''' xdg-open on Linux. The name is resolved against the current directory.
     ''' </summary>
     Private Sub ヘルプToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ヘルプToolStripMenuItem1.Click
         Dim helprun As System.Diagnostics.Process
@@ -519,7 +519,13 @@ Partial Public Class Form1
         Try
             ' A missing file or a missing file association raises an exception here, which is
             ' shown to the user instead of ending the program.
-            helprun = System.Diagnostics.Process.Start("minohelp.htm")
+            ' Mono on Linux does not hand a document to the desktop's viewer by itself, so the help
+            ' file goes to xdg-open there.
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                helprun = System.Diagnostics.Process.Start("xdg-open", "minohelp.htm")
+            Else
+                helprun = System.Diagnostics.Process.Start("minohelp.htm")
+            End If
         Catch ex As Exception
             MessageBox.Show("ヘルプファイル(minohelp.htm)の読み込みに失敗しました。" & vbCr & ex.Message, "PelneRa Message", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
