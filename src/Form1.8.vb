@@ -517,8 +517,8 @@ Partial Public Class Form1
         Dim helprun As System.Diagnostics.Process
 
         Try
-            ' A missing file or a missing file association raises an exception here, which is
-            ' shown to the user instead of ending the program.
+            ' On Windows a missing file or file association, and on Linux a missing xdg-open, raises
+            ' an exception here, which is shown to the user instead of ending the program.
             ' Mono on Linux does not hand a document to the desktop's viewer by itself, so the help
             ' file goes to xdg-open there.
             If Environment.OSVersion.Platform = PlatformID.Unix Then
