@@ -49,14 +49,7 @@ Public Class MenuTests
     <Fact>
     Sub ExitEndsTheProgram()
         Ui.Run(Sub()
-                   Ui.Reset()
-                   Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
-                   AddHandler timer.Tick, Sub()
-                                              timer.Stop()
-                                              CType(Application.OpenForms(0), Global.PelneRa.Form1).終了ToolStripMenuItem.PerformClick()
-                                          End Sub
-                   timer.Start()
-                   Call New Global.PelneRa.My.MyApplication().Run(New String() {})
+                   Ui.RunProgram(Sub(f) f.終了ToolStripMenuItem.PerformClick())
                    Assert.Equal(0, Application.OpenForms.Count)
                    Assert.True(File.Exists("pelnera.ini"))
                End Sub)

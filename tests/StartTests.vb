@@ -3,18 +3,13 @@ Public Class StartTests
     <Fact>
     Sub MyApplicationOpensForm1InDecShowingZero()
         Ui.Run(Sub()
-                   Ui.Reset()
                    Dim shown As Global.PelneRa.Form1 = Nothing
                    Dim texts As String() = Nothing
-                   Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
-                   AddHandler timer.Tick, Sub()
-                                              timer.Stop()
-                                              shown = CType(Application.OpenForms(0), Global.PelneRa.Form1)
-                                              texts = {shown.L_main.Text, shown.L_hex.Text, shown.L_dec.Text, shown.L_oct.Text, shown.L_bin.Text}
-                                              shown.Close()
-                                          End Sub
-                   timer.Start()
-                   Call New Global.PelneRa.My.MyApplication().Run(New String() {})
+                   Ui.RunProgram(Sub(f)
+                                     shown = f
+                                     texts = {f.L_main.Text, f.L_hex.Text, f.L_dec.Text, f.L_oct.Text, f.L_bin.Text}
+                                     f.Close()
+                                 End Sub)
                    Assert.Equal({"0.", "0", "0", "0", "0"}, texts)
                    Assert.Equal("PelneRa", shown.Text)
                    Assert.Equal(Color.FromArgb(0, 255, 0).ToArgb(), shown.B_dec.BackColor.ToArgb())

@@ -71,6 +71,21 @@ Module Ui
         Return f
     End Function
 
+    ''' <summary>
+    ''' Starts the program as its Sub Main does, through My.Application, and hands the main form to
+    ''' act once it is shown; act must end the program.
+    ''' </summary>
+    Sub RunProgram(act As Action(Of Global.PelneRa.Form1))
+        Reset()
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler timer.Tick, Sub()
+                                   timer.Stop()
+                                   act(CType(Application.OpenForms(0), Global.PelneRa.Form1))
+                               End Sub
+        timer.Start()
+        Call New Global.PelneRa.My.MyApplication().Run(New String() {})
+    End Sub
+
     ''' <summary>Clicks each button in turn, as a user would; a disabled button does nothing.</summary>
     Sub Click(ParamArray buttons As Button())
         For Each b In buttons
