@@ -539,6 +539,8 @@ Partial Public Class Form1
         ' This must stay equal to the maximum above. If they differ, the window becomes resizable
         ' and the controls, which are placed by absolute coordinates, do not follow.
         Me.MinimumSize = New Size(CInt(780 * ratio), CInt(350 * ratio))
+        ' Set the size too: when shrinking, Mono keeps the larger size it had instead of clamping it.
+        Me.Size = Me.MinimumSize
 
     End Sub
 

@@ -25,6 +25,22 @@ Public Class CustomizeTests
     End Sub
 
     <Fact>
+    Sub UntickingScaleBringsBackTheBaseSize()
+        Ui.Run(Sub()
+                   Dim f = Ui.Start()
+                   Customize(f, Sub(d)
+                                    d.CB_scale.Checked = True
+                                    d.OK_Button.PerformClick()
+                                End Sub)
+                   Customize(f, Sub(d)
+                                    d.CB_scale.Checked = False
+                                    d.OK_Button.PerformClick()
+                                End Sub)
+                   Assert.Equal(New Size(780, 350), f.Size)
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub CancelDropsColoursAndOptions()
         Ui.Run(Sub()
                    Dim f = Ui.Start()
