@@ -1242,7 +1242,7 @@ Partial Class Dialog2
         '
         'Dialog2
         '
-        Me.AcceptButton = Me.Cancel_Button
+        Me.AcceptButton = Me.OK_Button
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.CancelButton = Me.Cancel_Button

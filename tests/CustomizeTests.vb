@@ -41,6 +41,18 @@ Public Class CustomizeTests
     End Sub
 
     <Fact>
+    Sub EnterConfirmsTheDialog()
+        Ui.Run(Sub()
+                   Dim f = Ui.Start()
+                   Customize(f, Sub(d)
+                                    d.CB_arrange.Checked = True
+                                    d.CB_arrange.PreProcessMessage(Message.Create(d.CB_arrange.Handle, 256, New IntPtr(Keys.Enter), IntPtr.Zero))
+                                End Sub)
+                   Assert.True(Global.PelneRa.Form1.env_arrange)
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub CancelDropsColoursAndOptions()
         Ui.Run(Sub()
                    Dim f = Ui.Start()
