@@ -283,6 +283,9 @@ Partial Public Class Form1
                 before_input = 1
             Case 5
                 before_input = 1
+            ' After CE mid-calculation, the recalled value becomes the second operand.
+            Case 6
+                before_input = 1
         End Select
 
         If inbase = "HEX" Then

@@ -449,14 +449,15 @@ Partial Public Class Form1
                 If digitpoint > 0 Then
                     periodflag = True
                 Else '-1ならピリオドなし
+                    periodflag = False
                     wk_str3 = wk_str3 & "." '13.の様な状態か0.
 
                 End If
             End If
 
             ' Every listed state moves to 1. State 2 first saves the current L_main text into
-            ' data_first before it is overwritten. A value outside 0 to 5 leaves before_input as
-            ' it was.
+            ' data_first before it is overwritten. State 6, after CE mid-calculation, keeps
+            ' data_first. A value outside 0 to 6 leaves before_input as it was.
             Select Case before_input
                 Case 0
                     before_input = 1
@@ -470,6 +471,8 @@ Partial Public Class Form1
                 Case 4
                     before_input = 1
                 Case 5
+                    before_input = 1
+                Case 6
                     before_input = 1
             End Select
 

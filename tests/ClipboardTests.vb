@@ -42,6 +42,20 @@ Public Class ClipboardTests
     End Sub
 
     <Fact>
+    Sub PasteStartsAWholeNewEntryAfterAFractionAndAfterCe()
+        Ui.Run(Sub()
+                   Dim f = Ui.Start()
+                   Ui.Click(f.B_num1, f.B_period, f.B_num5)
+                   Clipboard.SetText("13")
+                   Ui.Click(f.B_paste, f.B_num4)
+                   Assert.Equal("134.", f.L_main.Text)
+                   Clipboard.SetText("4")
+                   Ui.Click(f.B_add, f.B_num3, f.B_ce, f.B_paste, f.B_equale)
+                   Assert.Equal("138.", f.L_main.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub PastedMinusCountsOnlyBeforeDigitsAndLeadingPointGetsAZero()
         Ui.Run(Sub()
                    Dim f = Ui.Start()

@@ -47,6 +47,15 @@ Public Class MemoryTests
     End Sub
 
     <Fact>
+    Sub GetAfterCeMidCalculationIsTheSecondOperand()
+        Ui.Run(Sub()
+                   Dim f = Ui.Start()
+                   Ui.Click(f.B_num5, f.B_paste01, f.B_ca, f.B_num2, f.B_add, f.B_num3, f.B_ce, f.B_copy01, f.B_equale)
+                   Assert.Equal("7.", f.L_main.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Sub GetOfAnEmptySlotChangesNothing()
         Ui.Run(Sub()
                    Dim f = Ui.Start()
