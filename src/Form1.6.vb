@@ -466,7 +466,7 @@ Partial Public Class Form1
         ElseIf e.KeyCode = Keys.Add Or (e.Shift = True And e.KeyCode = Keys.Oemplus) Then
             evbefen_tasu()
             '	－
-        ElseIf e.KeyCode = Keys.Subtract Or e.KeyCode = Keys.OemMinus Then
+        ElseIf e.KeyCode = Keys.Subtract Or (e.Shift = False And e.KeyCode = Keys.OemMinus) Then
             evbefen_hiku()
             '	*
         ElseIf e.KeyCode = Keys.Multiply Or (e.Shift = True And e.KeyCode = Keys.OemSemicolon) Then

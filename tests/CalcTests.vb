@@ -10,6 +10,8 @@ Public Class CalcTests
                    Assert.Equal("10.", f.L_main.Text)
                    Ui.Press(f, Keys.D6, Keys.Multiply, Keys.D7, Keys.Subtract, Keys.D2, Keys.Divide, Keys.D4, Keys.Add, Keys.D1, Keys.Enter)
                    Assert.Equal("11.", f.L_main.Text)
+                   Ui.Press(f, Keys.D2, Keys.OemMinus, Keys.D9, Keys.Shift Or Keys.OemMinus)
+                   Assert.Equal({"-7.", ""}, {f.L_main.Text, f.L_sign.Text})
                End Sub)
     End Sub
 
