@@ -20,9 +20,11 @@ Partial Public Class Form1
             End If
             Return True
         ElseIf chktype1 = 2 Then
-            If chkdata = "HEX" Or chkdata = "DEC" Or chkdata = "OCT" Then
+            ' An empty slot keeps an empty base.
+            If chkdata = "" Or chkdata = "HEX" Or chkdata = "DEC" Or chkdata = "OCT" Then
                 Return False
             End If
+            Return True
         ElseIf chktype1 = 3 Then
             ' An empty value is accepted for every base.
             If chkdata = "" Then

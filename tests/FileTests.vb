@@ -30,6 +30,7 @@ Public Class FileTests
     <Theory>
     <InlineData(0, "1234567890123456789012345")>
     <InlineData(10, "BIN")>
+    <InlineData(11, "BIN")>
     <InlineData(20, "12G")>
     Sub LoadOfAFileThatFailsTheChecksClearsMemoryAndReports(line As Integer, bad As String)
         Ui.Run(Sub()
