@@ -14,12 +14,13 @@ Partial Public Class Form1
     ''' exception.
     ''' </summary>
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Dim sr As System.IO.StreamReader = Nothing
         Try
             ' The bare file name is resolved against the process's current directory, not the
             ' executable's folder. FormClosing writes to the same name.
             Dim fileName As String = "pelnera.ini"
             ' Shift JISで読み込む
-            Dim sr As New System.IO.StreamReader(fileName, System.Text.Encoding.GetEncoding(932))
+            sr = New System.IO.StreamReader(fileName, System.Text.Encoding.GetEncoding(932))
             '環境バージョン（旧バージョンの設定ファイルを判別するために必要）
 
             env_version = sr.ReadLine
@@ -349,9 +350,12 @@ Partial Public Class Form1
                     env_scale = False
                 End If
             End If
-            ' Close is reached only when every read succeeds.
+            ' Close is reached here only when every read succeeds. Finally closes the reader after
+            ' a failed read, so FormClosing can still overwrite the file.
             sr.Close()
         Catch ex As System.IO.FileNotFoundException
+        Finally
+            If sr IsNot Nothing Then sr.Close()
         End Try
     End Sub
 
