@@ -36,10 +36,14 @@ Module Ui
                          Catch ex As Exception
                              failure = ExceptionDispatchInfo.Capture(ex)
                          Finally
-                             For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                 f.Close()
-                             Next
-                             Application.DoEvents()
+                             Try
+                                 For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                     f.Close()
+                                 Next
+                                 Application.DoEvents()
+                             Catch ex As Exception
+                                 If failure Is Nothing Then failure = ExceptionDispatchInfo.Capture(ex)
+                             End Try
                              done.Set()
                          End Try
                      End Sub)
