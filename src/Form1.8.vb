@@ -350,11 +350,9 @@ Partial Public Class Form1
                     env_scale = False
                 End If
             End If
-            ' Close is reached here only when every read succeeds. Finally closes the reader after
-            ' a failed read, so FormClosing can still overwrite the file.
-            sr.Close()
         Catch ex As System.IO.FileNotFoundException
         Finally
+            ' Closed after a failed read too, so FormClosing can still overwrite the file.
             If sr IsNot Nothing Then sr.Close()
         End Try
     End Sub
