@@ -123,8 +123,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub evbefen_basechangedisplay(ByVal indata As String)
 
-        Dim wk_str As String = ""
-
         Try
 
             Select Case numbase

@@ -317,7 +317,6 @@ Partial Public Class Form1
     ''' the current numbase. Scanning stops once the digit limit for that base is reached.
     ''' </summary>
     Private Sub evbefen_paste()
-        Dim i As Integer
         Dim pastlen As Integer
         Dim tagetpoint As Integer = 0
         Dim digitpoint As Integer = 0

@@ -516,17 +516,15 @@ Partial Public Class Form1
     ''' xdg-open on Linux. The name is resolved against the current directory.
     ''' </summary>
     Private Sub ヘルプToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ヘルプToolStripMenuItem1.Click
-        Dim helprun As System.Diagnostics.Process
-
         Try
             ' On Windows a missing file or file association, and on Linux a missing xdg-open, raises
             ' an exception here, which is shown to the user instead of ending the program.
             ' Mono on Linux does not hand a document to the desktop's viewer by itself, so the help
             ' file goes to xdg-open there.
             If Environment.OSVersion.Platform = PlatformID.Unix Then
-                helprun = System.Diagnostics.Process.Start("xdg-open", "minohelp.htm")
+                System.Diagnostics.Process.Start("xdg-open", "minohelp.htm")
             Else
-                helprun = System.Diagnostics.Process.Start("minohelp.htm")
+                System.Diagnostics.Process.Start("minohelp.htm")
             End If
         Catch ex As Exception
             MessageBox.Show("ヘルプファイル(minohelp.htm)の読み込みに失敗しました。" & vbCr & ex.Message, "PelneRa Message", MessageBoxButtons.OK, MessageBoxIcon.Error)
