@@ -747,91 +747,91 @@ Public Class Dialog2
 
         ' Three-argument FromArgb gives opaque colours (alpha 255). For example, 255, 255, 255 is
         ' white and 0, 0, 0 is black.
-        exp01.BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(255, Byte), CType(255, Byte))
-        exp02.BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(255, Byte), CType(255, Byte))
-        exp03.BackColor = System.Drawing.Color.FromArgb(CType(192, Byte), CType(255, Byte), CType(192, Byte))
-        exp04.BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(255, Byte), CType(192, Byte))
-        exp05.BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(255, Byte), CType(255, Byte))
-        exp06.BackColor = System.Drawing.Color.FromArgb(CType(192, Byte), CType(255, Byte), CType(255, Byte))
+        exp01.BackColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        exp02.BackColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        exp03.BackColor = System.Drawing.Color.FromArgb(192, 255, 192)
+        exp04.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
+        exp05.BackColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        exp06.BackColor = System.Drawing.Color.FromArgb(192, 255, 255)
         ' All four cases hold the same defaults, bright green for the selected base and 210, 105,
         ' 30 for the others, so the result does not depend on which base is selected. Only a
         ' numbase outside 16, 10, 8 and 2 skips the reset of exp07 and exp08.
         Select Case Form1.numbase
             Case 16
-                exp07.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(255, Byte), CType(0, Byte))
-                exp08.BackColor = System.Drawing.Color.FromArgb(CType(210, Byte), CType(105, Byte), CType(30, Byte))
+                exp07.BackColor = System.Drawing.Color.FromArgb(0, 255, 0)
+                exp08.BackColor = System.Drawing.Color.FromArgb(210, 105, 30)
             Case 10
-                exp07.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(255, Byte), CType(0, Byte))
-                exp08.BackColor = System.Drawing.Color.FromArgb(CType(210, Byte), CType(105, Byte), CType(30, Byte))
+                exp07.BackColor = System.Drawing.Color.FromArgb(0, 255, 0)
+                exp08.BackColor = System.Drawing.Color.FromArgb(210, 105, 30)
             Case 8
-                exp07.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(255, Byte), CType(0, Byte))
-                exp08.BackColor = System.Drawing.Color.FromArgb(CType(210, Byte), CType(105, Byte), CType(30, Byte))
+                exp07.BackColor = System.Drawing.Color.FromArgb(0, 255, 0)
+                exp08.BackColor = System.Drawing.Color.FromArgb(210, 105, 30)
             Case 2
-                exp07.BackColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(255, Byte), CType(0, Byte))
-                exp08.BackColor = System.Drawing.Color.FromArgb(CType(210, Byte), CType(105, Byte), CType(30, Byte))
+                exp07.BackColor = System.Drawing.Color.FromArgb(0, 255, 0)
+                exp08.BackColor = System.Drawing.Color.FromArgb(210, 105, 30)
         End Select
-        exp09.BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(192, Byte), CType(192, Byte))
+        exp09.BackColor = System.Drawing.Color.FromArgb(255, 192, 192)
         ' The number button default is the same light grey (211, 211, 211) as the form background
         ' default on exp24.
-        exp10.BackColor = System.Drawing.Color.FromArgb(CType(211, Byte), CType(211, Byte), CType(211, Byte))
-        exp11.BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(224, Byte), CType(192, Byte))
-        exp12.BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(255, Byte), CType(255, Byte))
-        exp13.BackColor = System.Drawing.Color.FromArgb(CType(192, Byte), CType(255, Byte), CType(255, Byte))
-        exp14.BackColor = System.Drawing.Color.FromArgb(CType(192, Byte), CType(255, Byte), CType(192, Byte))
-        exp15.BackColor = System.Drawing.Color.FromArgb(CType(192, Byte), CType(192, Byte), CType(255, Byte))
-        exp16.BackColor = System.Drawing.Color.FromArgb(CType(192, Byte), CType(192, Byte), CType(255, Byte))
+        exp10.BackColor = System.Drawing.Color.FromArgb(211, 211, 211)
+        exp11.BackColor = System.Drawing.Color.FromArgb(255, 224, 192)
+        exp12.BackColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        exp13.BackColor = System.Drawing.Color.FromArgb(192, 255, 255)
+        exp14.BackColor = System.Drawing.Color.FromArgb(192, 255, 192)
+        exp15.BackColor = System.Drawing.Color.FromArgb(192, 192, 255)
+        exp16.BackColor = System.Drawing.Color.FromArgb(192, 192, 255)
         ' The ALL DELETE row defaults to pure red (255, 0, 0). Its text default below is white
         ' rather than black.
-        exp17.BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(0, Byte), CType(0, Byte))
-        exp18.BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(192, Byte), CType(192, Byte))
-        exp19.BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(255, Byte), CType(255, Byte))
-        exp20.BackColor = System.Drawing.Color.FromArgb(CType(192, Byte), CType(255, Byte), CType(255, Byte))
-        exp21.BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(255, Byte), CType(255, Byte))
-        exp22.BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(128, Byte), CType(128, Byte))
-        exp23.BackColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(255, Byte), CType(192, Byte))
+        exp17.BackColor = System.Drawing.Color.FromArgb(255, 0, 0)
+        exp18.BackColor = System.Drawing.Color.FromArgb(255, 192, 192)
+        exp19.BackColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        exp20.BackColor = System.Drawing.Color.FromArgb(192, 255, 255)
+        exp21.BackColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        exp22.BackColor = System.Drawing.Color.FromArgb(255, 128, 128)
+        exp23.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
         ' The form background has no text colour default; exp24's text colour is left as it was.
-        exp24.BackColor = System.Drawing.Color.FromArgb(CType(211, Byte), CType(211, Byte), CType(211, Byte))
+        exp24.BackColor = System.Drawing.Color.FromArgb(211, 211, 211)
         ' Text colours default to black on every row except ALL DELETE.
-        exp01.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-        exp02.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-        exp03.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-        exp04.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-        exp05.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-        exp06.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
+        exp01.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+        exp02.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+        exp03.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+        exp04.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+        exp05.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+        exp06.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
         ' As with the back colours, every case sets black, so only an unmatched numbase makes a
         ' difference here.
         Select Case Form1.numbase
             Case 16
-                exp07.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-                exp08.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
+                exp07.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+                exp08.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
             Case 10
-                exp07.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-                exp08.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
+                exp07.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+                exp08.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
             Case 8
-                exp07.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-                exp08.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
+                exp07.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+                exp08.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
             Case 2
-                exp07.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-                exp08.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
+                exp07.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+                exp08.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
         End Select
-        exp09.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-        exp10.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-        exp11.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-        exp12.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-        exp13.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-        exp14.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-        exp15.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-        exp16.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
+        exp09.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+        exp10.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+        exp11.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+        exp12.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+        exp13.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+        exp14.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+        exp15.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+        exp16.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
         ' White text on the red ALL DELETE default; this is the only row whose default text colour
         ' is not black.
-        exp17.ForeColor = System.Drawing.Color.FromArgb(CType(255, Byte), CType(255, Byte), CType(255, Byte))
-        exp18.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-        exp19.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-        exp20.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-        exp21.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
-        exp22.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
+        exp17.ForeColor = System.Drawing.Color.FromArgb(255, 255, 255)
+        exp18.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+        exp19.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+        exp20.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+        exp21.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
+        exp22.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
         ' exp24's text colour is not reset; OK never reads it, so it has no effect.
-        exp23.ForeColor = System.Drawing.Color.FromArgb(CType(0, Byte), CType(0, Byte), CType(0, Byte))
+        exp23.ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
     End Sub
 
 End Class
